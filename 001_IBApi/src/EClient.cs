@@ -1,0 +1,116 @@
+using System;
+using System.Net.Sockets;
+
+using IBApi.protobuf;
+using Google.Protobuf;
+
+namespace IBApi
+{
+    /// <summary>
+    /// Provides access to the trading API. This class implements all the
+    /// methods necessary to communicate with the trading server. 
+    /// </summary>
+    public partial class EClient
+    {
+        protected EReaderSignal eReaderSignal;
+        protected EClientSocket clientSocket;
+        protected int clientId;
+
+        public EClient(EReaderSignal signal) 
+        {
+            this.eReaderSignal = signal;
+            clientSocket = new EClientSocket(this, signal);
+            // A value of -1 marks the client as having no client id. Close restores it to -1.
+            ClientId = -1;
+        }
+
+        public virtual int ClientId
+        {
+            get { return clientId; }
+            set { clientId = value; }
+        }
+
+        //! [isConnected]
+        public virtual bool IsConnected()
+        {
+            return clientSocket.IsConnected();
+        }
+        //! [isConnected]
+        public virtual bool IsConnecting()
+        {
+            return clientSocket.IsConnecting();
+        }
+
+        //! [eDisconnect]
+        public virtual void Close()
+        {
+            //send close to server
+            close(); //to stop reading candle
+
+            CashBalanceRepository.SaveCashBalance();
+
+            PositionDataBase.AddPositionDataPoint();
+
+            OptionChainManagement.SavePositionsJson();
+
+            SellingContracts();
+
+            Console.WriteLine("\nAutotrader will now take a snapshot of current positions and cash balance in: saveddata/cashbalance.txt, /saveddata/portfolio/load/positiondb.txt to be used for the next run.\n");
+
+            Console.WriteLine("See you next time!");
+
+            this.clientSocket.eDisconnect();
+
+            this.clientId = -1;
+        }
+        //! [eDisconnect]
+
+        private void SellingContracts()
+        {
+            // Open, active and completed orders are processed in this order during shutdown.
+            processOpenOrdersRequest();
+
+            processExecutionActiveOrders();
+
+            processCompletedOrdersRequest();
+        }
+
+
+        //! [reqmktdata]
+        public virtual void reqMrkDataRedis(int tickerId, Contract contract)
+        {
+            // The contract id is narrowed to int by this cast. An id outside the int range would
+            // wrap.
+            int contractId = (int)contract.Conid;
+            int marketDataType = (int)MarketDataType;
+
+            OpenBars.AddTickerReq(tickerId, contractId, marketDataType);
+        }
+        //! [reqmktdata]
+
+        /// <summary>
+        /// Sets the market data type used for subsequent market data requests.
+        /// </summary>
+        /// <param name="marketDataType">The market data type</param>
+        //! [reqmktdata]
+        public virtual void reqMarketDataType(int marketDataType)
+        {
+            if (!IsConnected())
+            {
+                ReportNotConnected();
+                return;
+            }
+
+            // This only stores the type. It takes effect in later reqMrkDataRedis calls and is not
+            // sent to the server here.
+            MarketDataType = marketDataType;
+        }
+
+        private void ReportNotConnected()
+        {
+            // NO_VALID_ID is used because the error is not tied to any request id.
+            eWrapper.error(EClientErrors.NO_VALID_ID, EClientErrors.NOT_CONNECTED.Code, EClientErrors.NOT_CONNECTED.Message);
+        }
+        //! [reqmktdata]
+    }
+}

@@ -1,0 +1,15 @@
+using System.Runtime.InteropServices;
+
+namespace IBApi
+{
+    [ComVisible(true)]
+    public class HistoricalTick
+    {
+        public long Time { [return: MarshalAs(UnmanagedType.I8)] get; }
+        public double Price { get; }
+        /// <summary>
+        /// Size is decimal here but is marshalled to COM as a 64-bit integer.
+        /// </summary>
+        public decimal Size { [return: MarshalAs(UnmanagedType.I8)] get; }
+    }
+}
