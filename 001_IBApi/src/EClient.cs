@@ -1,4 +1,5 @@
 using System;
+using System.IO;
 using System.Net.Sockets;
 
 using IBApi.protobuf;
@@ -15,6 +16,7 @@ namespace IBApi
         protected EReaderSignal eReaderSignal;
         protected EClientSocket clientSocket;
         protected int clientId;
+        protected internal EWrapper eWrapper;
 
         public EClient(EReaderSignal signal) 
         {
@@ -22,6 +24,28 @@ namespace IBApi
             clientSocket = new EClientSocket(this, signal);
             // A value of -1 marks the client as having no client id. Close restores it to -1.
             ClientId = -1;
+        }
+
+        public EClient(EWrapper wrapper, EReaderSignal signal) : this(signal)
+        {
+            eWrapper = wrapper;
+        }
+
+        /// <summary>
+        /// The market data type that reqMarketDataType stores for later reqMrkDataRedis calls.
+        /// </summary>
+        protected int MarketDataType { get; set; }
+
+        /// <summary>
+        /// Connects to the server and starts reading its messages on a thread of their own.
+        /// </summary>
+        public virtual void connect(string host, int port, int clientId)
+        {
+            clientSocket.eConnect(host, port, clientId);
+            if (!IsConnected())
+                return;
+            ClientId = clientId;
+            new EReader(clientSocket, eReaderSignal).PutMessageToQueue();
         }
 
         public virtual int ClientId
@@ -65,6 +89,11 @@ namespace IBApi
         }
         //! [eDisconnect]
 
+        private void close()
+        {
+            OpenBars.StopAll();
+        }
+
         private void SellingContracts()
         {
             // Open, active and completed orders are processed in this order during shutdown.
@@ -75,13 +104,39 @@ namespace IBApi
             processCompletedOrdersRequest();
         }
 
+        private void processOpenOrdersRequest()
+        {
+            sendRequest(OutgoingMessages.RequestOpenOrders);
+        }
+
+        private void processExecutionActiveOrders()
+        {
+            sendRequest(OutgoingMessages.RequestExecutions);
+        }
+
+        private void processCompletedOrdersRequest()
+        {
+            sendRequest(OutgoingMessages.RequestCompletedOrders);
+        }
+
+        private void sendRequest(OutgoingMessages request)
+        {
+            if (!IsConnected())
+            {
+                ReportNotConnected();
+                return;
+            }
+
+            var message = new MemoryStream();
+            new BinaryWriter(message).AddParameter(request, clientSocket.ServerVersion);
+            clientSocket.Send(message.ToArray());
+        }
+
 
         //! [reqmktdata]
         public virtual void reqMrkDataRedis(int tickerId, Contract contract)
         {
-            // The contract id is narrowed to int by this cast. An id outside the int range would
-            // wrap.
-            int contractId = (int)contract.Conid;
+            int contractId = (int)contract.ConId;
             int marketDataType = (int)MarketDataType;
 
             OpenBars.AddTickerReq(tickerId, contractId, marketDataType);

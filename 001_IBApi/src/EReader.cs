@@ -19,7 +19,7 @@ namespace IBApi
 
         // No Need to lock here as all the interactions with it are done via EWrapper or EReaderSignal which are thread-safe
 
-        protected EReader(EClientSocket clientSocket, EReaderSignal signal)
+        public EReader(EClientSocket clientSocket, EReaderSignal signal)
         {
             this.tcpStream = clientSocket.TcpStream;
             this.clientSocket = clientSocket;

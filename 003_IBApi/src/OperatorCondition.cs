@@ -21,6 +21,14 @@ namespace IBApi
         public bool IsMore { get; set; }
 
         /// <summary>
+        /// "more" or "less", as IsMore says.
+        /// </summary>
+        protected string OpDirction()
+        {
+            return IsMore ? "more" : "less";
+        }
+
+        /// <summary>
         /// Human readable string representation of this condition
         /// </summary>
         /// <returns></returns>

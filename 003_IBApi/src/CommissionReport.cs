@@ -1,0 +1,6 @@
+namespace IBApi
+{
+    public class CommissionReport
+    {
+    }
+}

@@ -1,0 +1,7 @@
+namespace IBApi
+{
+    public enum OrderConditionType
+    {
+        Margin = 1
+    }
+}
