@@ -657,7 +657,8 @@ namespace TWSAPI_VBSample
 
 		/// <summary>
 		/// Same pattern. Swaps retry until no other thread changed the list between the read and
-		/// the write.
+		/// the write. Bond contract details arrive on their own event, so a screen that lists every
+		/// contract detail must subscribe to both this and BondContractDataProtoBuf.
 		/// </summary>
 		public event ContractDataProtoBufEventHandler ContractDataProtoBuf
 		{

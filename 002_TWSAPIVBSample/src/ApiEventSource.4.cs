@@ -19,6 +19,10 @@ internal partial class ApiEventSource : EWrapper
     public event TickGenericProtoBufEventHandler? TickGenericProtoBuf;
     public event TickStringProtoBufEventHandler? TickStringProtoBuf;
     public event TickSnapshotEndProtoBufEventHandler? TickSnapshotEndProtoBuf;
+    /// <summary>
+    /// Depth updates come through two separate events, so a depth screen must handle both
+    /// UpdateMarketDepthProtoBuf and UpdateMarketDepthL2ProtoBuf.
+    /// </summary>
     public event UpdateMarketDepthProtoBufEventHandler? UpdateMarketDepthProtoBuf;
     public event UpdateMarketDepthL2ProtoBufEventHandler? UpdateMarketDepthL2ProtoBuf;
     public event MarketDataTypeProtoBufEventHandler? MarketDataTypeProtoBuf;
