@@ -60,8 +60,11 @@ namespace Stubs
             {
                 var stream = client.GetStream();
                 int clientId = int.Parse(ReadMessage(stream)[0]);
+                // The id is taken before the handshake is answered, so a client whose connect has
+                // returned holds it against any client that connects after it.
+                var added = clients.TryAdd(clientId, client);
                 Send(stream, MinServerVer.PROTOBUF);
-                if (!clients.TryAdd(clientId, client))
+                if (!added)
                 {
                     log.WriteLine($"client {clientId}: turned away, the id is in use");
                     Send(stream, (int)IncomingMessages.Error, EClientErrors.NO_VALID_ID, DuplicateClientIdCode,
