@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.IO;
 using System.Text;
 
@@ -33,6 +34,32 @@ namespace Tests
                 w.AddParameter((bool?)false);
                 w.AddParameter((bool?)null);
             }));
+        }
+
+        [Fact]
+        public void DecimalsKeepEveryDigitAndTheirUnsetMarkerGoesOutEmpty()
+        {
+            Assert.Equal(Fields("0.1234567890123456789", ""), Encode(w =>
+            {
+                w.AddParameter(0.1234567890123456789m);
+                w.AddParameter(decimal.MaxValue);
+            }));
+        }
+
+        [Fact]
+        public void FractionsGoOutWithAPointUnderACommaLocale()
+        {
+            var culture = CultureInfo.CurrentCulture;
+            CultureInfo.CurrentCulture = new CultureInfo("de-DE");
+            try
+            {
+                Assert.Equal("1.5\0" + "2.5\0", Encode(w => { w.AddParameterMax(1.5); w.AddParameter(2.5m); }));
+                Assert.Equal("1.5\0", EMessage.makeField(1.5));
+            }
+            finally
+            {
+                CultureInfo.CurrentCulture = culture;
+            }
         }
 
         [Fact]

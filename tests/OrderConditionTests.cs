@@ -26,5 +26,15 @@ namespace Tests
             Assert.True(read.IsConjunction);
             Assert.Equal("the margin cushion percent is more than 30%", read.ToString());
         }
+
+        [Fact]
+        public void ConditionsDifferingInThresholdOrConjunctionAreNotEqualAndEqualOnesHashAlike()
+        {
+            var condition = new MarginCondition { Percent = 30, IsMore = true, IsConjunction = true };
+
+            Assert.Equal(condition.GetHashCode(), new MarginCondition { Percent = 30, IsMore = true, IsConjunction = true }.GetHashCode());
+            Assert.NotEqual(condition, new MarginCondition { Percent = 40, IsMore = true, IsConjunction = true });
+            Assert.NotEqual(condition, new MarginCondition { Percent = 30, IsMore = true, IsConjunction = false });
+        }
     }
 }

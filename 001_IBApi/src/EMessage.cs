@@ -1,5 +1,6 @@
 using System;
 using System.Diagnostics;
+using System.Globalization;
 
 using Google.Protobuf;
 
@@ -32,7 +33,7 @@ namespace IBApi
                 if (c == eolChar)
                     throw new FormatException();
 #endif
-            string ret = string.Format("{0}{1}", val ?? "", nularr);
+            string ret = string.Format(CultureInfo.InvariantCulture, "{0}{1}", val ?? "", nularr);
             System.Type T = val?.GetType();
             if (T == typeof(double) ||
                 T == typeof(decimal) ||

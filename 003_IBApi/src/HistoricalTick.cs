@@ -8,8 +8,8 @@ namespace IBApi
         public long Time { [return: MarshalAs(UnmanagedType.I8)] get; }
         public double Price { get; }
         /// <summary>
-        /// Size is decimal here but is marshalled to COM as a 64-bit integer.
+        /// Size is decimal here and is marshalled to COM as a DECIMAL.
         /// </summary>
-        public decimal Size { [return: MarshalAs(UnmanagedType.I8)] get; }
+        public decimal Size { [return: MarshalAs(UnmanagedType.Struct)] get; }
     }
 }

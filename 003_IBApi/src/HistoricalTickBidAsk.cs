@@ -10,9 +10,9 @@ namespace IBApi
         public double PriceBid { get; }
         public double PriceAsk { get; }
         /// <summary>
-        /// Both sizes are decimal in .NET yet cross COM as 64-bit integers, like Time.
+        /// Both sizes are decimal in .NET and cross COM as DECIMALs, unlike Time.
         /// </summary>
-        public decimal SizeBid { [return: MarshalAs(UnmanagedType.I8)] get; }
-        public decimal SizeAsk { [return: MarshalAs(UnmanagedType.I8)] get; }
+        public decimal SizeBid { [return: MarshalAs(UnmanagedType.Struct)] get; }
+        public decimal SizeAsk { [return: MarshalAs(UnmanagedType.Struct)] get; }
     }
 }

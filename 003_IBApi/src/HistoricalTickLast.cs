@@ -9,9 +9,9 @@ namespace IBApi
         public TickAttribLast TickAttribLast { get; }
         public double Price { get; }
         /// <summary>
-        /// Decimal Size crosses COM as a 64-bit integer, as Time does.
+        /// Decimal Size crosses COM as a DECIMAL, not as a 64-bit integer as Time does.
         /// </summary>
-        public decimal Size { [return: MarshalAs(UnmanagedType.I8)] get; }
+        public decimal Size { [return: MarshalAs(UnmanagedType.Struct)] get; }
         public string Exchange { get; }
         public string SpecialConditions { get; }
     }

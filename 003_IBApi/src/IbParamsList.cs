@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.IO;
 using System.Text;
 
@@ -9,9 +10,9 @@ namespace IBApi
     {
         public static void AddParameter(this BinaryWriter source, decimal value)
         {
-            // Goes through the double overload, so digits beyond double precision are lost before
-            // encoding.
-            source.AddParameter(Decimal.ToDouble(value));
+            // decimal.MaxValue marks an unset value and is sent as an empty field; other values keep
+            // every digit.
+            source.AddParameter(value == decimal.MaxValue ? "" : value.ToString(CultureInfo.InvariantCulture));
         }
 
         public static void AddParameter(this BinaryWriter source, byte[] bytes)
@@ -96,7 +97,7 @@ namespace IBApi
         public static void AddParameterMax(this BinaryWriter source, double value)
         {
             // double.MaxValue marks an unset value and is sent as an empty field.
-            var str = value == double.MaxValue ? "" : value.ToString();
+            var str = value == double.MaxValue ? "" : value.ToString(CultureInfo.InvariantCulture);
             source.AddParameter(str);
         }
 

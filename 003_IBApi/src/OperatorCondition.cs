@@ -38,16 +38,17 @@ namespace IBApi
         }
         public override bool Equals(object obj)
         {
-            // Equality needs the same runtime type and the same IsMore; Value plays no part.
+            // Equality needs the same runtime type, conjunction, direction and Value.
             if (this == obj) return true;
             if (obj == null || GetType() != obj.GetType()) return false;
             var o = (OperatorCondition) obj;
-            return IsMore == o.IsMore;
+            return IsConjunction == o.IsConjunction && IsMore == o.IsMore && Value == o.Value;
         }
         public override int GetHashCode()
         {
-            var result = base.GetHashCode();
-            // Combines the base hash with IsMore, e.g. base 5 and IsMore true give 86.
+            var result = Value?.GetHashCode() ?? 0;
+            // Combines Value's hash with IsMore, e.g. 5 and IsMore true give 86, so equal conditions
+            // hash alike.
             result = 17 * result + (IsMore ? 1 : 0);
             return result;
         }
