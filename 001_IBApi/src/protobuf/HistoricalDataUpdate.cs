@@ -22,18 +22,18 @@ namespace IBApi.protobuf {
     /// Field number for the "historicalDataBar" field.
     public const int HistoricalDataBarFieldNumber = 2;
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public static pb::MessageParser<HistoricalDataUpdate> Parser { get { return _parser; } }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public static pbr::MessageDescriptor Descriptor {
       // Index 0 relies on this message being the first type in its file descriptor.
       get { return global::IBApi.protobuf.HistoricalDataUpdateReflection.Descriptor.MessageTypes[0]; }
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     pbr::MessageDescriptor pb::IMessage.Descriptor {
       get { return Descriptor; }
@@ -48,12 +48,12 @@ namespace IBApi.protobuf {
 
     private global::IBApi.protobuf.HistoricalDataBar historicalDataBar_;
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalDataUpdate() {
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalDataUpdate(HistoricalDataUpdate other) : this() {
       _hasBits0 = other._hasBits0;
@@ -63,13 +63,13 @@ namespace IBApi.protobuf {
       _unknownFields = pb::UnknownFieldSet.Clone(other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalDataUpdate Clone() {
       return new HistoricalDataUpdate(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public int ReqId {
       // An unset ReqId reads as 0, so use HasReqId to tell it apart from an explicit 0.
@@ -82,20 +82,20 @@ namespace IBApi.protobuf {
     }
 
     /// <summary>Gets whether the "reqId" field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasReqId {
       get { return (_hasBits0 & 1) != 0; }
     }
     /// <summary>Clears the value of the "reqId" field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearReqId() {
       // Only the presence bit is dropped; reqId_ keeps its old value, but the getter hides it.
       _hasBits0 &= ~1;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public global::IBApi.protobuf.HistoricalDataBar HistoricalDataBar {
       get { return historicalDataBar_; }
@@ -105,13 +105,13 @@ namespace IBApi.protobuf {
       }
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override bool Equals(object other) {
       return Equals(other as HistoricalDataUpdate);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool Equals(HistoricalDataUpdate other) {
       if (ReferenceEquals(other, null)) {
@@ -127,7 +127,7 @@ namespace IBApi.protobuf {
       return Equals(_unknownFields, other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override int GetHashCode() {
       int hash = 1;
@@ -139,19 +139,19 @@ namespace IBApi.protobuf {
       return hash;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override string ToString() {
       return pb::JsonFormatter.ToDiagnosticString(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void WriteTo(pb::CodedOutputStream output) {
       output.WriteRawMessage(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     void pb::IBufferMessage.InternalWriteTo(ref pb::WriteContext output) {
       if (HasReqId) {
@@ -170,7 +170,7 @@ namespace IBApi.protobuf {
       }
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public int CalculateSize() {
       int size = 0;
@@ -189,7 +189,7 @@ namespace IBApi.protobuf {
       return size;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void MergeFrom(HistoricalDataUpdate other) {
       // Merging null changes nothing.
@@ -209,13 +209,13 @@ namespace IBApi.protobuf {
       _unknownFields = pb::UnknownFieldSet.MergeFrom(_unknownFields, other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void MergeFrom(pb::CodedInputStream input) {
       input.ReadRawMessage(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     void pb::IBufferMessage.InternalMergeFrom(ref pb::ParseContext input) {
       uint tag;

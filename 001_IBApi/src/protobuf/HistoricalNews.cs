@@ -66,17 +66,17 @@ namespace IBApi.protobuf {
     /// <summary>Field number for the "headline" field.</summary>
     public const int HeadlineFieldNumber = 5;
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public static pb::MessageParser<HistoricalNews> Parser { get { return _parser; } }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public static pbr::MessageDescriptor Descriptor {
       get { return global::IBApi.protobuf.HistoricalNewsReflection.Descriptor.MessageTypes[0]; }
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     pbr::MessageDescriptor pb::IMessage.Descriptor {
       get { return Descriptor; }
@@ -105,12 +105,12 @@ namespace IBApi.protobuf {
 
     private string headline_;
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalNews() {
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalNews(HistoricalNews other) : this() {
       _hasBits0 = other._hasBits0;
@@ -122,13 +122,13 @@ namespace IBApi.protobuf {
       _unknownFields = pb::UnknownFieldSet.Clone(other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public HistoricalNews Clone() {
       return new HistoricalNews(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public int ReqId {
       get { if ((_hasBits0 & 1) != 0) { return reqId_; } else { return ReqIdDefaultValue; } }
@@ -139,19 +139,19 @@ namespace IBApi.protobuf {
     }
 
     /// <summary>Gets whether the "reqId" field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasReqId {
       get { return (_hasBits0 & 1) != 0; }
     }
     /// <summary>Clears the value of the "reqId" field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearReqId() {
       _hasBits0 &= ~1;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public string Time {
       get { return time_ ?? TimeDefaultValue; }
@@ -160,19 +160,19 @@ namespace IBApi.protobuf {
       }
     }
     /// <summary>Gets whether the time field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasTime {
       get { return time_ != null; }
     }
     /// <summary>Clears the value of the time field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearTime() {
       time_ = null;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public string ProviderCode {
       get { return providerCode_ ?? ProviderCodeDefaultValue; }
@@ -181,19 +181,19 @@ namespace IBApi.protobuf {
       }
     }
     /// <summary>Gets whether the "providerCode" field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasProviderCode {
       get { return providerCode_ != null; }
     }
     /// <summary>Clears the value of the "providerCode" field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearProviderCode() {
       providerCode_ = null;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public string ArticleId {
       get { return articleId_ ?? ArticleIdDefaultValue; }
@@ -202,19 +202,19 @@ namespace IBApi.protobuf {
       }
     }
     /// <summary>Gets whether the articleId field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasArticleId {
       get { return articleId_ != null; }
     }
     /// <summary>Clears the value of the articleId field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearArticleId() {
       articleId_ = null;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public string Headline {
       get { return headline_ ?? HeadlineDefaultValue; }
@@ -223,25 +223,25 @@ namespace IBApi.protobuf {
       }
     }
     /// <summary>Gets whether the "headline" field is set</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool HasHeadline {
       get { return headline_ != null; }
     }
     /// <summary>Clears the value of the "headline" field</summary>
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void ClearHeadline() {
       headline_ = null;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override bool Equals(object other) {
       return Equals(other as HistoricalNews);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public bool Equals(HistoricalNews other) {
       if (ReferenceEquals(other, null)) {
@@ -258,7 +258,7 @@ namespace IBApi.protobuf {
       return Equals(_unknownFields, other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override int GetHashCode() {
       int hash = 1;
@@ -273,19 +273,19 @@ namespace IBApi.protobuf {
       return hash;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public override string ToString() {
       return pb::JsonFormatter.ToDiagnosticString(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void WriteTo(pb::CodedOutputStream output) {
       output.WriteRawMessage(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     void pb::IBufferMessage.InternalWriteTo(ref pb::WriteContext output) {
       if (HasReqId) {
@@ -313,7 +313,7 @@ namespace IBApi.protobuf {
       }
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public int CalculateSize() {
       int size = 0;
@@ -338,7 +338,7 @@ namespace IBApi.protobuf {
       return size;
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void MergeFrom(HistoricalNews other) {
       if (other == null) {
@@ -362,13 +362,13 @@ namespace IBApi.protobuf {
       _unknownFields = pb::UnknownFieldSet.MergeFrom(_unknownFields, other._unknownFields);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     public void MergeFrom(pb::CodedInputStream input) {
       input.ReadRawMessage(this);
     }
 
-    [pbr::GeneratedCode("protoc", null)]
+    [global::System.CodeDom.Compiler.GeneratedCode("protoc", null)]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute]
     void pb::IBufferMessage.InternalMergeFrom(ref pb::ParseContext input) {
       uint tag;
