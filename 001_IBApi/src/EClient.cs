@@ -136,10 +136,7 @@ namespace IBApi
         //! [reqmktdata]
         public virtual void reqMrkDataRedis(int tickerId, Contract contract)
         {
-            int contractId = (int)contract.ConId;
-            int marketDataType = (int)MarketDataType;
-
-            OpenBars.AddTickerReq(tickerId, contractId, marketDataType);
+            OpenBars.AddTickerReq(tickerId, contract.ConId, MarketDataType);
         }
         //! [reqmktdata]
 

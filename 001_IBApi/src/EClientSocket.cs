@@ -19,16 +19,16 @@ namespace IBApi
 
         public EClientSocket(EClient client, EReaderSignal signal)
         {
-            uSocket = client;
+            Client = client;
             eReaderSignal = signal;
         }
 
         /// <summary>
         /// The client that owns this socket; the decoder hands messages through it to its wrapper.
         /// </summary>
-        public EClient uSocket { get; }
+        public EClient Client { get; }
 
-        public EWrapper eWrapper => uSocket.eWrapper;
+        public EWrapper eWrapper => Client.eWrapper;
 
         public Stream TcpStream { get; private set; }
 

@@ -15,7 +15,7 @@ namespace IBApi
         protected Dictionary<string,int> ErrorCodeMsgEndString = new Dictionary<string, int>();
 
         protected int serverVersion;
-        protected EClient uSocket;
+        protected EClient client;
         protected EReaderSignal eReaderSignal;
 
         private readonly List<byte> input = new List<byte>();
@@ -23,10 +23,10 @@ namespace IBApi
         // length has been passed.
         private int position;
 
-        public EDecoder(int serverVersion, EClient uSocket, EReaderSignal signal)
+        public EDecoder(int serverVersion, EClient client, EReaderSignal signal)
         {
             this.serverVersion = serverVersion;
-            this.uSocket = uSocket;
+            this.client = client;
             eReaderSignal = signal;
         }
 
@@ -58,7 +58,7 @@ namespace IBApi
                 {
                     int id = int.Parse(ReadString());
                     int errorCode = int.Parse(ReadString());
-                    uSocket.eWrapper.error(id, errorCode, ReadString());
+                    client.eWrapper.error(id, errorCode, ReadString());
                     eReaderSignal.issueSignal();
                 }
                 // Any other message is skipped whole.

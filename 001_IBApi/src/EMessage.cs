@@ -9,7 +9,7 @@ namespace IBApi
 {
     public static class EMessage
     {
-        public static readonly char eolChar = (char)0;
+        public static readonly char eolChar = '\0';
         static private string _eol;
         static public string Eol
         {
@@ -27,13 +27,12 @@ namespace IBApi
         //! [argsencoding]
         public static string makeField(object val)
         {
-            string nularr = Eol;
 #if DEBUG
             foreach (char c in val?.ToString() ?? string.Empty)
                 if (c == eolChar)
                     throw new FormatException();
 #endif
-            string ret = string.Format(CultureInfo.InvariantCulture, "{0}{1}", val ?? "", nularr);
+            string ret = string.Format(CultureInfo.InvariantCulture, "{0}{1}", val ?? "", Eol);
             System.Type T = val?.GetType();
             if (T == typeof(double) ||
                 T == typeof(decimal) ||

@@ -26,7 +26,7 @@ namespace IBApi
 
             // The decoder takes the server version at construction, so the reader must be created
             // after the socket has finished its connect handshake.
-            processMsgsDecoder = new EDecoder(clientSocket.ServerVersion, clientSocket.uSocket, signal);
+            processMsgsDecoder = new EDecoder(clientSocket.ServerVersion, clientSocket.Client, signal);
         }
 
         public bool IsConnected()
@@ -87,10 +87,9 @@ namespace IBApi
         //! [putmessagetoqueue]
         public void PutMessageToQueue()
         {
-            EReader dummy = this;
             // Each call starts a new thread running Run. Calling it twice would give two readers
             // on the same stream.
-            Thread thr = new Thread(dummy.Run);
+            Thread thr = new Thread(Run);
             thr.Start();
         }
         //! [putmessagetoqueue]

@@ -6,13 +6,13 @@ namespace IBApi
         /// <summary>
         /// Backing fields for Price and Size; a default struct reads zero for both.
         /// </summary>
-        private double hi;
-        private decimal hj;
+        private double price;
+        private decimal size;
 
-        public double Price { readonly get => hi; set => hi = value; }
+        public double Price { readonly get => price; set => price = value; }
         
 
-        public decimal Size { readonly get => hj; set => hj = value; }
+        public decimal Size { readonly get => size; set => size = value; }
     }
     //! [histogramdataentry]
 }

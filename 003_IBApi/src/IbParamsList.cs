@@ -29,7 +29,7 @@ namespace IBApi
             // cutoff value from MessageCutoff.Criteria as a second field.
             source.AddParameter((int)outgoingMessage);
             if (serverVersion >= MinServerVer.PROTOBUF)
-                source.AddParameter((int) MessageCutoff.Criteria[outgoingMessage]);
+                source.AddParameter(MessageCutoff.Criteria[outgoingMessage]);
         }
 
         public static void AddParameter(this BinaryWriter source, int value)

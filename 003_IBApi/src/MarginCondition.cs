@@ -30,7 +30,7 @@ namespace IBApi
         /// <returns></returns>
         public override string ToString()
         {
-            return CondPropOfString() + " is " + OpDirction() + " than " + Percent + "%";
+            return CondPropOfString() + " is " + OpDirection() + " than " + Percent + "%";
         }
 
         protected override bool TryParse(string cond)

@@ -23,7 +23,7 @@ namespace IBApi
         /// <summary>
         /// "more" or "less", as IsMore says.
         /// </summary>
-        protected string OpDirction()
+        protected string OpDirection()
         {
             return IsMore ? "more" : "less";
         }
@@ -34,7 +34,7 @@ namespace IBApi
         /// <returns></returns>
         public override string ToString()
         {
-            return CondPropOfString() + " is " + OpDirction() + " than " + Value;
+            return CondPropOfString() + " is " + OpDirection() + " than " + Value;
         }
         public override bool Equals(object obj)
         {
