@@ -30,12 +30,12 @@ namespace TWSAPI_VBSample
 				// comparand untouched. A raiser that has already read the old list keeps calling
 				// exactly the handlers it saw. With no subscribers the field is null and Combine
 				// returns value itself; adding null leaves the list as it was.
-				TickByTickBidAskEventHandler value2 = (TickByTickBidAskEventHandler) Delegate.Combine(comparand, value);
-				// CompareExchange stores value2 only if the field still holds comparand, and
+				TickByTickBidAskEventHandler combined = (TickByTickBidAskEventHandler) Delegate.Combine(comparand, value);
+				// CompareExchange stores combined only if the field still holds comparand, and
 				// always returns what the field held. If another thread subscribed or unsubscribed
 				// in between, the two differ, nothing is written, and the loop retries from the
 				// newer list, so neither change is lost.
-				handler = Interlocked.CompareExchange<TickByTickBidAskEventHandler>(ref this.TickByTickBidAskEvent, value2, comparand);
+				handler = Interlocked.CompareExchange<TickByTickBidAskEventHandler>(ref this.TickByTickBidAskEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 			}
@@ -52,10 +52,10 @@ namespace TWSAPI_VBSample
 				// two removals to stop it. If value is not in the list, the same list comes back
 				// and the swap changes nothing. Removing the last subscriber leaves null in the
 				// field.
-				TickByTickBidAskEventHandler value2 = (TickByTickBidAskEventHandler) Delegate.Remove(comparand, value);
+				TickByTickBidAskEventHandler removed = (TickByTickBidAskEventHandler) Delegate.Remove(comparand, value);
 				// Same retry as in add: an unsubscribe racing with a subscribe on another thread
 				// can't overwrite it, and neither can be dropped.
-				handler = Interlocked.CompareExchange<TickByTickBidAskEventHandler>(ref this.TickByTickBidAskEvent, value2, comparand);
+				handler = Interlocked.CompareExchange<TickByTickBidAskEventHandler>(ref this.TickByTickBidAskEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 			}
@@ -74,10 +74,10 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  TickByTickMidPointEventHandler value2 = (TickByTickMidPointEventHandler)Delegate.Combine(comparand, value);
+				  TickByTickMidPointEventHandler combined = (TickByTickMidPointEventHandler)Delegate.Combine(comparand, value);
 				  // The type argument is inferred here; the swap is the same one spelled out with
 				  // an explicit type above.
-				  handler = Interlocked.CompareExchange(ref this.TickByTickMidPointEvent, value2, comparand);
+				  handler = Interlocked.CompareExchange(ref this.TickByTickMidPointEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -88,10 +88,10 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  TickByTickMidPointEventHandler value2 = (TickByTickMidPointEventHandler)Delegate.Remove(comparand, value);
+				  TickByTickMidPointEventHandler removed = (TickByTickMidPointEventHandler)Delegate.Remove(comparand, value);
 				  // Retries until no other thread has changed the list between the read and the
 				  // swap.
-				  handler = Interlocked.CompareExchange(ref this.TickByTickMidPointEvent, value2, comparand);
+				  handler = Interlocked.CompareExchange(ref this.TickByTickMidPointEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -109,8 +109,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  OrderBoundEventHandler value2 = (OrderBoundEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.OrderBoundEvent, value2, comparand);
+				  OrderBoundEventHandler combined = (OrderBoundEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.OrderBoundEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -121,8 +121,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  OrderBoundEventHandler value2 = (OrderBoundEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.OrderBoundEvent, value2, comparand);
+				  OrderBoundEventHandler removed = (OrderBoundEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.OrderBoundEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -141,8 +141,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CompletedOrderEventHandler value2 = (CompletedOrderEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CompletedOrderEvent, value2, comparand);
+				  CompletedOrderEventHandler combined = (CompletedOrderEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CompletedOrderEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -153,8 +153,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CompletedOrderEventHandler value2 = (CompletedOrderEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CompletedOrderEvent, value2, comparand);
+				  CompletedOrderEventHandler removed = (CompletedOrderEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CompletedOrderEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -173,8 +173,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CompletedOrdersEndEventHandler value2 = (CompletedOrdersEndEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CompletedOrdersEndEvent, value2, comparand);
+				  CompletedOrdersEndEventHandler combined = (CompletedOrdersEndEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CompletedOrdersEndEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -185,8 +185,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CompletedOrdersEndEventHandler value2 = (CompletedOrdersEndEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CompletedOrdersEndEvent, value2, comparand);
+				  CompletedOrdersEndEventHandler removed = (CompletedOrdersEndEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CompletedOrdersEndEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -204,8 +204,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  ReplaceFAEndEventHandler value2 = (ReplaceFAEndEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.ReplaceFAEndEvent, value2, comparand);
+				  ReplaceFAEndEventHandler combined = (ReplaceFAEndEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.ReplaceFAEndEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -216,8 +216,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  ReplaceFAEndEventHandler value2 = (ReplaceFAEndEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.ReplaceFAEndEvent, value2, comparand);
+				  ReplaceFAEndEventHandler removed = (ReplaceFAEndEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.ReplaceFAEndEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -235,8 +235,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					WshMetaDataEventHandler value2 = (WshMetaDataEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<WshMetaDataEventHandler>(ref this.WshMetaDataEvent, value2, comparand);
+					WshMetaDataEventHandler combined = (WshMetaDataEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<WshMetaDataEventHandler>(ref this.WshMetaDataEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -247,8 +247,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					WshMetaDataEventHandler value2 = (WshMetaDataEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<WshMetaDataEventHandler>(ref this.WshMetaDataEvent, value2, comparand);
+					WshMetaDataEventHandler removed = (WshMetaDataEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<WshMetaDataEventHandler>(ref this.WshMetaDataEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -266,8 +266,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					WshEventDataEventHandler value2 = (WshEventDataEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<WshEventDataEventHandler>(ref this.WshEventDataEvent, value2, comparand);
+					WshEventDataEventHandler combined = (WshEventDataEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<WshEventDataEventHandler>(ref this.WshEventDataEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -278,8 +278,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					WshEventDataEventHandler value2 = (WshEventDataEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<WshEventDataEventHandler>(ref this.WshEventDataEvent, value2, comparand);
+					WshEventDataEventHandler removed = (WshEventDataEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<WshEventDataEventHandler>(ref this.WshEventDataEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -296,8 +296,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  HistoricalScheduleEventHandler value2 = (HistoricalScheduleEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.HistoricalScheduleEvent, value2, comparand);
+				  HistoricalScheduleEventHandler combined = (HistoricalScheduleEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.HistoricalScheduleEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -308,8 +308,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  HistoricalScheduleEventHandler value2 = (HistoricalScheduleEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.HistoricalScheduleEvent, value2, comparand);
+				  HistoricalScheduleEventHandler removed = (HistoricalScheduleEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.HistoricalScheduleEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -326,8 +326,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  UserInfoEventHandler value2 = (UserInfoEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.UserInfoEvent, value2, comparand);
+				  UserInfoEventHandler combined = (UserInfoEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.UserInfoEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -338,8 +338,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  UserInfoEventHandler value2 = (UserInfoEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.UserInfoEvent, value2, comparand);
+				  UserInfoEventHandler removed = (UserInfoEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.UserInfoEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -356,8 +356,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CurrentTimeInMillisEventHandler value2 = (CurrentTimeInMillisEventHandler)Delegate.Combine(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CurrentTimeInMillisEvent, value2, comparand);
+				  CurrentTimeInMillisEventHandler combined = (CurrentTimeInMillisEventHandler)Delegate.Combine(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CurrentTimeInMillisEvent, combined, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -368,8 +368,8 @@ namespace TWSAPI_VBSample
 			  do
 			  {
 				  comparand = handler;
-				  CurrentTimeInMillisEventHandler value2 = (CurrentTimeInMillisEventHandler)Delegate.Remove(comparand, value);
-				  handler = Interlocked.CompareExchange(ref this.CurrentTimeInMillisEvent, value2, comparand);
+				  CurrentTimeInMillisEventHandler removed = (CurrentTimeInMillisEventHandler)Delegate.Remove(comparand, value);
+				  handler = Interlocked.CompareExchange(ref this.CurrentTimeInMillisEvent, removed, comparand);
 			  }
 			  while (handler != comparand);
 		  }
@@ -387,8 +387,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OrderStatusProtoBufEventHandler value2 = (OrderStatusProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<OrderStatusProtoBufEventHandler>(ref this.OrderStatusProtoBufEvent, value2, comparand);
+					OrderStatusProtoBufEventHandler combined = (OrderStatusProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<OrderStatusProtoBufEventHandler>(ref this.OrderStatusProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -399,8 +399,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OrderStatusProtoBufEventHandler value2 = (OrderStatusProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<OrderStatusProtoBufEventHandler>(ref this.OrderStatusProtoBufEvent, value2, comparand);
+					OrderStatusProtoBufEventHandler removed = (OrderStatusProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<OrderStatusProtoBufEventHandler>(ref this.OrderStatusProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -418,8 +418,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OpenOrderProtoBufEventHandler value2 = (OpenOrderProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<OpenOrderProtoBufEventHandler>(ref this.OpenOrderProtoBufEvent, value2, comparand);
+					OpenOrderProtoBufEventHandler combined = (OpenOrderProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<OpenOrderProtoBufEventHandler>(ref this.OpenOrderProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -430,8 +430,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OpenOrderProtoBufEventHandler value2 = (OpenOrderProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<OpenOrderProtoBufEventHandler>(ref this.OpenOrderProtoBufEvent, value2, comparand);
+					OpenOrderProtoBufEventHandler removed = (OpenOrderProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<OpenOrderProtoBufEventHandler>(ref this.OpenOrderProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -449,8 +449,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OpenOrdersEndProtoBufEventHandler value2 = (OpenOrdersEndProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<OpenOrdersEndProtoBufEventHandler>(ref this.OpenOrdersEndProtoBufEvent, value2, comparand);
+					OpenOrdersEndProtoBufEventHandler combined = (OpenOrdersEndProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<OpenOrdersEndProtoBufEventHandler>(ref this.OpenOrdersEndProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -461,8 +461,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OpenOrdersEndProtoBufEventHandler value2 = (OpenOrdersEndProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<OpenOrdersEndProtoBufEventHandler>(ref this.OpenOrdersEndProtoBufEvent, value2, comparand);
+					OpenOrdersEndProtoBufEventHandler removed = (OpenOrdersEndProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<OpenOrdersEndProtoBufEventHandler>(ref this.OpenOrdersEndProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -480,8 +480,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ErrorMessageProtoBufEventHandler value2 = (ErrorMessageProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<ErrorMessageProtoBufEventHandler>(ref this.ErrorMessageProtoBufEvent, value2, comparand);
+					ErrorMessageProtoBufEventHandler combined = (ErrorMessageProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<ErrorMessageProtoBufEventHandler>(ref this.ErrorMessageProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -492,8 +492,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ErrorMessageProtoBufEventHandler value2 = (ErrorMessageProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<ErrorMessageProtoBufEventHandler>(ref this.ErrorMessageProtoBufEvent, value2, comparand);
+					ErrorMessageProtoBufEventHandler removed = (ErrorMessageProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<ErrorMessageProtoBufEventHandler>(ref this.ErrorMessageProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -512,8 +512,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ExecutionDetailsProtoBufEventHandler value2 = (ExecutionDetailsProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<ExecutionDetailsProtoBufEventHandler>(ref this.ExecutionDetailsProtoBufEvent, value2, comparand);
+					ExecutionDetailsProtoBufEventHandler combined = (ExecutionDetailsProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<ExecutionDetailsProtoBufEventHandler>(ref this.ExecutionDetailsProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -524,8 +524,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ExecutionDetailsProtoBufEventHandler value2 = (ExecutionDetailsProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<ExecutionDetailsProtoBufEventHandler>(ref this.ExecutionDetailsProtoBufEvent, value2, comparand);
+					ExecutionDetailsProtoBufEventHandler removed = (ExecutionDetailsProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<ExecutionDetailsProtoBufEventHandler>(ref this.ExecutionDetailsProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -543,8 +543,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ExecutionDetailsEndProtoBufEventHandler value2 = (ExecutionDetailsEndProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<ExecutionDetailsEndProtoBufEventHandler>(ref this.ExecutionDetailsEndProtoBufEvent, value2, comparand);
+					ExecutionDetailsEndProtoBufEventHandler combined = (ExecutionDetailsEndProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<ExecutionDetailsEndProtoBufEventHandler>(ref this.ExecutionDetailsEndProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -555,8 +555,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ExecutionDetailsEndProtoBufEventHandler value2 = (ExecutionDetailsEndProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<ExecutionDetailsEndProtoBufEventHandler>(ref this.ExecutionDetailsEndProtoBufEvent, value2, comparand);
+					ExecutionDetailsEndProtoBufEventHandler removed = (ExecutionDetailsEndProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<ExecutionDetailsEndProtoBufEventHandler>(ref this.ExecutionDetailsEndProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -574,8 +574,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					CompletedOrderProtoBufEventHandler value2 = (CompletedOrderProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<CompletedOrderProtoBufEventHandler>(ref this.CompletedOrderProtoBufEvent, value2, comparand);
+					CompletedOrderProtoBufEventHandler combined = (CompletedOrderProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<CompletedOrderProtoBufEventHandler>(ref this.CompletedOrderProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -586,8 +586,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					CompletedOrderProtoBufEventHandler value2 = (CompletedOrderProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<CompletedOrderProtoBufEventHandler>(ref this.CompletedOrderProtoBufEvent, value2, comparand);
+					CompletedOrderProtoBufEventHandler removed = (CompletedOrderProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<CompletedOrderProtoBufEventHandler>(ref this.CompletedOrderProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -605,8 +605,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					CompletedOrdersEndProtoBufEventHandler value2 = (CompletedOrdersEndProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<CompletedOrdersEndProtoBufEventHandler>(ref this.CompletedOrdersEndProtoBufEvent, value2, comparand);
+					CompletedOrdersEndProtoBufEventHandler combined = (CompletedOrdersEndProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<CompletedOrdersEndProtoBufEventHandler>(ref this.CompletedOrdersEndProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -617,8 +617,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					CompletedOrdersEndProtoBufEventHandler value2 = (CompletedOrdersEndProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<CompletedOrdersEndProtoBufEventHandler>(ref this.CompletedOrdersEndProtoBufEvent, value2, comparand);
+					CompletedOrdersEndProtoBufEventHandler removed = (CompletedOrdersEndProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<CompletedOrdersEndProtoBufEventHandler>(ref this.CompletedOrdersEndProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -636,8 +636,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OrderBoundProtoBufEventHandler value2 = (OrderBoundProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<OrderBoundProtoBufEventHandler>(ref this.OrderBoundProtoBufEvent, value2, comparand);
+					OrderBoundProtoBufEventHandler combined = (OrderBoundProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<OrderBoundProtoBufEventHandler>(ref this.OrderBoundProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -648,8 +648,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					OrderBoundProtoBufEventHandler value2 = (OrderBoundProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<OrderBoundProtoBufEventHandler>(ref this.OrderBoundProtoBufEvent, value2, comparand);
+					OrderBoundProtoBufEventHandler removed = (OrderBoundProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<OrderBoundProtoBufEventHandler>(ref this.OrderBoundProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -669,8 +669,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ContractDataProtoBufEventHandler value2 = (ContractDataProtoBufEventHandler) Delegate.Combine(comparand, value);
-					handler = Interlocked.CompareExchange<ContractDataProtoBufEventHandler>(ref this.ContractDataProtoBufEvent, value2, comparand);
+					ContractDataProtoBufEventHandler combined = (ContractDataProtoBufEventHandler) Delegate.Combine(comparand, value);
+					handler = Interlocked.CompareExchange<ContractDataProtoBufEventHandler>(ref this.ContractDataProtoBufEvent, combined, comparand);
 				}
 				while (handler != comparand);
 			}
@@ -681,8 +681,8 @@ namespace TWSAPI_VBSample
 				do
 				{
 					comparand = handler;
-					ContractDataProtoBufEventHandler value2 = (ContractDataProtoBufEventHandler) Delegate.Remove(comparand, value);
-					handler = Interlocked.CompareExchange<ContractDataProtoBufEventHandler>(ref this.ContractDataProtoBufEvent, value2, comparand);
+					ContractDataProtoBufEventHandler removed = (ContractDataProtoBufEventHandler) Delegate.Remove(comparand, value);
+					handler = Interlocked.CompareExchange<ContractDataProtoBufEventHandler>(ref this.ContractDataProtoBufEvent, removed, comparand);
 				}
 				while (handler != comparand);
 			}
